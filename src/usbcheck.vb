@@ -1,0 +1,28 @@
+Imports System.IO
+
+Public Class usbcheck
+
+    Public Shared Function checkUsb() As Boolean
+        If config.CFG_USB_NAME_DISP = "" Or config.CFG_USB = False Then Return False
+        Dim usbList As New ArrayList
+        Dim currentLabel As String
+        Try
+            For Each di As DriveInfo In My.Computer.FileSystem.Drives
+                If di.DriveType = DriveType.Removable AndAlso di.IsReady Then
+                    currentLabel = di.VolumeLabel.ToUpper.ToUpper
+                    usbList.Add(currentLabel)
+                End If
+            Next
+
+            If usbList.Contains(config.CFG_USB_NAME_DISP.ToUpper) Then
+                Return True
+            Else
+                Return False
+            End If
+
+        Catch ex As Exception
+
+        End Try
+        Return False
+    End Function
+End Class

@@ -203,6 +203,12 @@ Public Class main
     Public Sub mensaje_update(ByVal mensaje As String, ByVal color_panel As Color, ByVal activo As Boolean)
 
         Try
+            ' Desde thread_updater el mensaje pasa al hilo de la ventana
+            If Me.InvokeRequired Then
+                Me.Invoke(New Action(Of String, Color, Boolean)(AddressOf mensaje_update), mensaje, color_panel, activo)
+                Exit Sub
+            End If
+
             pupdates.FillColor = color_panel
             pupdates.Refresh()
             aviso_update.Text = mensaje

@@ -44,7 +44,8 @@ Public Class config
             Dim lector As System.IO.StreamReader = New System.IO.StreamReader(archivo, System.Text.Encoding.Default, True)
 
             Do While Not (lector.EndOfStream)
-                Dim campos() As String = lector.ReadLine.ToUpper.Split("=")
+                Dim linea As String = lector.ReadLine
+                Dim campos() As String = linea.ToUpper.Split("=")
                 If campos.Length = 2 Then
                     Dim nombre As String = campos(0)
                     Dim valor As String = campos(1)
@@ -76,6 +77,7 @@ Public Class config
                             CFG_USB_NAME_DISP = valor
                         End If
                     ElseIf nombre = "PATH.BACKGROUND" Then
+                        valor = linea.Split("=")(1) 'la ruta conserva sus mayusculas
                         If My.Computer.FileSystem.FileExists(valor) Then
                             CFG_PATH_BACKGROUND = valor
                         Else

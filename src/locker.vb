@@ -49,13 +49,13 @@ Public Class locker
         'cargamos la imagen de fondo
         Dim TMP_PIC_LOAD As New PictureBox
         If My.Computer.FileSystem.FileExists(config.CFG_PATH_BACKGROUND) Then
-            TMP_PIC_LOAD.Load(config.CFG_PATH_BACKGROUND)
+            TMP_PIC_LOAD.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_BACKGROUND)))
             pmain.BackgroundImage = TMP_PIC_LOAD.Image 'Imagen que tendra el panel
             pmain.BackgroundImageLayout = ImageLayout.Stretch
             mensaje.Visible = False
         Else
             If My.Computer.FileSystem.FileExists(config.CFG_PATH_DEFAULT_BACKGROUND) Then
-                TMP_PIC_LOAD.Load(config.CFG_PATH_DEFAULT_BACKGROUND)
+                TMP_PIC_LOAD.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_DEFAULT_BACKGROUND)))
                 pmain.BackgroundImage = TMP_PIC_LOAD.Image 'Imagen que tendra el panel
                 pmain.BackgroundImageLayout = ImageLayout.Stretch
                 mensaje.Visible = True
@@ -126,7 +126,7 @@ Public Class locker
             DESACTIVADO = False
             Try
                 Try
-                    My.Computer.Audio.Play(config.CFG_PATH_ALARM)
+                    If config.CFG_ALARM Then My.Computer.Audio.Play(config.CFG_PATH_ALARM)
                 Catch ex As Exception
                 End Try
                 add_error(t_password.Text)

@@ -62,11 +62,11 @@ Public Class checkpassword
         End If
     End Sub
 
-    Private Sub pass_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pass_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_password.GotFocus
         t_password.BackColor = Color.Azure
     End Sub
 
-    Private Sub pass_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pass_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_password.LostFocus
         t_password.BackColor = Color.Lavender
     End Sub
 #End Region
@@ -80,7 +80,7 @@ Public Class checkpassword
         eval_campos()
     End Sub
 
-    Private Sub pass_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub pass_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_password.KeyDown
         If e.KeyCode = Keys.Enter Then
             btnContinuar()
         End If

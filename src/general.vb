@@ -179,7 +179,8 @@ Public Class general
         Try
             System.Diagnostics.Process.Start(webOficial)
         Catch ex As Exception
-
+            ' Mono no abre una direccion con Process.Start: se la pasamos al abridor de Linux
+            Try : System.Diagnostics.Process.Start("xdg-open", webOficial) : Catch : End Try
         End Try
     End Sub
 
@@ -187,7 +188,8 @@ Public Class general
         Try
             System.Diagnostics.Process.Start(webPerfil)
         Catch ex As Exception
-
+            ' Mono no abre una direccion con Process.Start: se la pasamos al abridor de Linux
+            Try : System.Diagnostics.Process.Start("xdg-open", webPerfil) : Catch : End Try
         End Try
     End Sub
 
@@ -195,7 +197,8 @@ Public Class general
         Try
             System.Diagnostics.Process.Start(webPortfolio)
         Catch ex As Exception
-
+            ' Mono no abre una direccion con Process.Start: se la pasamos al abridor de Linux
+            Try : System.Diagnostics.Process.Start("xdg-open", webPortfolio) : Catch : End Try
         End Try
     End Sub
 
@@ -203,7 +206,8 @@ Public Class general
         Try
             System.Diagnostics.Process.Start(webFicha)
         Catch ex As Exception
-
+            ' Mono no abre una direccion con Process.Start: se la pasamos al abridor de Linux
+            Try : System.Diagnostics.Process.Start("xdg-open", webFicha) : Catch : End Try
         End Try
     End Sub
 

@@ -85,6 +85,9 @@ Public Class logo
 
             End If
 
+            ' La ventana principal solo vuelve al salir del programa
+            salida()
+
 
         Catch ex As Exception
             'Error
@@ -96,6 +99,8 @@ Public Class logo
     End Sub
 
     Public Sub salida()
+        ' Sin ventana principal en el contexto, Mono entrega la salida al bucle del programa
+        My.Application.ApplicationContext.MainForm = Nothing
         System.Windows.Forms.Application.Exit()
     End Sub
 

@@ -42,7 +42,9 @@ Public Class Servidor
 
     Private Sub Responder(ByVal flujo As NetworkStream)
         Dim lector As New StreamReader(flujo, Encoding.ASCII)
-        Dim partes() As String = lector.ReadLine().Split(" "c) ' GET http://host/ruta HTTP/1.1
+        Dim linea As String = lector.ReadLine() ' GET http://host/ruta HTTP/1.1
+        If linea Is Nothing Then Return ' cerrada sin pedir nada
+        Dim partes() As String = linea.Split(" "c)
         Do While lector.ReadLine() <> ""
         Loop
 

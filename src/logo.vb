@@ -60,10 +60,11 @@ Public Class logo
             'Cargar programa principal
             Call cargar_master_local()
 
+            Dim mainform As main = Nothing
             ' An empty master means no local password, so the main window opens without the login
             ' check.
             If getMaster() = "" Then 'No tiene configurada clave local, no usamos panel login
-                Dim mainform As New main
+                mainform = New main
                 ' The splash is TopMost, so it is hidden before the dialogs to keep it from
                 ' covering them.
                 Me.Hide()
@@ -74,7 +75,7 @@ Public Class logo
                 Me.Hide()
                 ' Cancelling the password check exits the application.
                 If login.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Dim mainform As New main
+                    mainform = New main
                     Me.Hide()
                     mainform.ShowDialog()
 
@@ -85,8 +86,11 @@ Public Class logo
 
             End If
 
-            ' La ventana principal solo vuelve al salir del programa
-            salida()
+            ' La ventana principal vuelve al salir del programa, pero tambien al pasar a la bandeja,
+            ' donde el programa sigue en este bucle hasta que main.salida lo termine. El splash oculto
+            ' deja de ser la ventana principal del contexto: Mono le cuelga los menus y mensajes de main
+            My.Application.ApplicationContext.MainForm = Nothing
+            If mainform Is Nothing OrElse mainform.SALIDA_AUTORIZADA Then salida()
 
 
         Catch ex As Exception

@@ -15,7 +15,7 @@ Public Class main
     Dim ESTADO_ACTUAL As String
 
     Private CONFIGURANDO_USB As Boolean
-    Private SALIDA_AUTORIZADA As Boolean
+    Friend SALIDA_AUTORIZADA As Boolean
 
     '' Thread actualzacion asyn
     Private thread_updater As System.Threading.Thread

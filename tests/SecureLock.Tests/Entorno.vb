@@ -22,20 +22,8 @@ Public Module Entorno
     ' Deletes what the program saved and puts its options back as they start, after the agreement
     ' was accepted. The mouse lock stays off: it calls user32.dll, which this platform lacks.
     Public Sub Limpiar()
-        ' A quit that the program's Application.Exit leaves behind ends the next modal loop at once:
-        ' throwaway dialogs take them, until one stays open and is closed here.
-        Dim cerrada As Boolean
-        Do
-            Using f As New Form
-                cerrada = False
-                Dim reloj As IDisposable = Responder(Function(x) x Is f, Sub(x)
-                                                                        cerrada = True
-                                                                        x.Close()
-                                                                    End Sub)
-                f.ShowDialog()
-                reloj.Dispose()
-            End Using
-        Loop Until cerrada
+        Do While SalidaPendiente()
+        Loop
         For Each d As String In {"Options", "Reports", "Images"}
             If Directory.Exists(Path.Combine(Carpeta, d)) Then Directory.Delete(Path.Combine(Carpeta, d), True)
         Next
@@ -51,6 +39,21 @@ Public Module Entorno
         config.CFG_PATH_ALARM = general.d_sound & "alarma.wav"
         Mensajes.Clear()
     End Sub
+
+    ' A quit that the program's Application.Exit leaves behind ends the next modal loop at once: a
+    ' throwaway dialog takes it, or stays open and is closed here. True when it took one.
+    Public Function SalidaPendiente() As Boolean
+        Dim cerrada As Boolean = False
+        Using f As New Form
+            Dim reloj As IDisposable = Responder(Function(x) x Is f, Sub(x)
+                                                                    cerrada = True
+                                                                    x.Close()
+                                                                End Sub)
+            f.ShowDialog()
+            reloj.Dispose()
+        End Using
+        Return Not cerrada
+    End Function
 
     ' ShowDialog and MsgBox return only once their window closes: every 50 ms a pool timer asks the
     ' test's thread (through BeginInvoke, which every message loop runs) for an open window that fits,

@@ -62,9 +62,7 @@ Public Class DES
         Dim DESDecryptedBytes() As Byte
         DESDecryptedBytes = _MemStream.ToArray
         _MemStream.Close()
-        For i As Int32 = 0 To UBound(DESDecryptedBytes)
-            DecryptedValue.Append(Chr(DESDecryptedBytes(i)))
-        Next
+        DecryptedValue.Append(UTF8Encoding.UTF8.GetString(DESDecryptedBytes))
 
         Return DecryptedValue.ToString
     End Function

@@ -35,6 +35,7 @@ Public Module Entorno
         config.CFG_LOCKMOUSE = False
         config.CFG_ALARM = True
         config.CFG_USB = False
+        config.CFG_USB_NAME_DISP = ""
         config.CFG_PATH_BACKGROUND = ""
         config.CFG_PATH_ALARM = general.d_sound & "alarma.wav"
         Mensajes.Clear()

@@ -50,6 +50,15 @@ Public Class OpcionesTests
     End Sub
 
     <Fact>
+    Public Sub UsbDeviceNameKeepsItsAccentsInTheOptionsFile()
+        config.CFG_USB_NAME_DISP = "LLAVE_ÑANDÚ"
+        config.guardar()
+        config.CFG_USB_NAME_DISP = ""
+        config.cargar()
+        Assert.Equal("LLAVE_ÑANDÚ", config.CFG_USB_NAME_DISP)
+    End Sub
+
+    <Fact>
     Public Sub LockScreenShowsThePickedBackgroundAfterARestart()
         Dim fondo As String = general.d_imagenes & "MyBackground.jpg"
         Using imagen As New Bitmap(40, 30), archivo As FileStream = File.Create(fondo)

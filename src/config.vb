@@ -41,55 +41,55 @@ Public Class config
     Public Shared Sub cargar()
         Try
             Dim archivo As String = general.CONFIG_FILE
-            Dim lector As System.IO.StreamReader = New System.IO.StreamReader(archivo, System.Text.Encoding.Default, True)
+            Using lector As System.IO.StreamReader = New System.IO.StreamReader(archivo, System.Text.Encoding.Default, True)
 
-            Do While Not (lector.EndOfStream)
-                Dim linea As String = lector.ReadLine
-                Dim campos() As String = linea.ToUpper.Split("=")
-                If campos.Length = 2 Then
-                    Dim nombre As String = campos(0)
-                    Dim valor As String = campos(1)
+                Do While Not (lector.EndOfStream)
+                    Dim linea As String = lector.ReadLine
+                    Dim campos() As String = linea.ToUpper.Split("=")
+                    If campos.Length = 2 Then
+                        Dim nombre As String = campos(0)
+                        Dim valor As String = campos(1)
 
-                    If nombre = "SAVELOGS" Then
-                        If valor = "TRUE" Then
-                            CFG_SAVELOGS = True
-                        Else
-                            CFG_SAVELOGS = False
+                        If nombre = "SAVELOGS" Then
+                            If valor = "TRUE" Then
+                                CFG_SAVELOGS = True
+                            Else
+                                CFG_SAVELOGS = False
+                            End If
+                        ElseIf nombre = "LOCKMOUSE" Then
+                            If valor = "TRUE" Then
+                                CFG_LOCKMOUSE = True
+                            Else
+                                CFG_LOCKMOUSE = False
+                            End If
+                        ElseIf nombre = "ALARM" Then
+                            If valor = "TRUE" Then
+                                CFG_ALARM = True
+                            Else
+                                CFG_ALARM = False
+                            End If
+                        ElseIf nombre = "USBLOCK" Then
+                            valor = DES.CicloDesencriptar(valor, "", 1)
+                            If valor = "" Then
+                                CFG_USB = False
+                            Else
+                                CFG_USB = True
+                                CFG_USB_NAME_DISP = valor
+                            End If
+                        ElseIf nombre = "PATH.BACKGROUND" Then
+                            valor = linea.Split("=")(1) 'la ruta conserva sus mayusculas
+                            If My.Computer.FileSystem.FileExists(valor) Then
+                                CFG_PATH_BACKGROUND = valor
+                            Else
+                                CFG_PATH_BACKGROUND = CFG_PATH_DEFAULT_BACKGROUND
+                            End If
                         End If
-                    ElseIf nombre = "LOCKMOUSE" Then
-                        If valor = "TRUE" Then
-                            CFG_LOCKMOUSE = True
-                        Else
-                            CFG_LOCKMOUSE = False
-                        End If
-                    ElseIf nombre = "ALARM" Then
-                        If valor = "TRUE" Then
-                            CFG_ALARM = True
-                        Else
-                            CFG_ALARM = False
-                        End If
-                    ElseIf nombre = "USBLOCK" Then
-                        valor = DES.CicloDesencriptar(valor, "", 1)
-                        If valor = "" Then
-                            CFG_USB = False
-                        Else
-                            CFG_USB = True
-                            CFG_USB_NAME_DISP = valor
-                        End If
-                    ElseIf nombre = "PATH.BACKGROUND" Then
-                        valor = linea.Split("=")(1) 'la ruta conserva sus mayusculas
-                        If My.Computer.FileSystem.FileExists(valor) Then
-                            CFG_PATH_BACKGROUND = valor
-                        Else
-                            CFG_PATH_BACKGROUND = CFG_PATH_DEFAULT_BACKGROUND
-                        End If
+
+
                     End If
+                Loop
 
-
-                End If
-            Loop
-
-            lector.Close()
+            End Using
         Catch ex As Exception
 
         End Try

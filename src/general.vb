@@ -158,14 +158,14 @@ Public Class general
                 fichero.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Public Shared Function borrar_master() As Boolean
         Try
             clearMaster()
-            My.Computer.FileSystem.DeleteFile(AUTO_LOCK_FILE)
+            If My.Computer.FileSystem.FileExists(AUTO_LOCK_FILE) Then My.Computer.FileSystem.DeleteFile(AUTO_LOCK_FILE)
 
             Return True
         Catch ex As Exception

@@ -168,8 +168,9 @@ Public Class main
                 ' The server reply must be a plain number. CDec parses it with the current
                 ' culture, and text it cannot parse throws and ends up as "Unable to contact with
                 ' the server."
-                Dim version_actualizacion As Decimal = CDec(Lector.ReadToEnd)
+                Dim respuesta_servidor As String = Lector.ReadToEnd
                 Lector.Close()
+                Dim version_actualizacion As Decimal = CDec(respuesta_servidor)
 
                 '' Existe actualizacion
                 If version_actualizacion > general.version_actual Then
@@ -611,6 +612,7 @@ Public Class main
     Public Sub borrar_user_login()
 
         t_password.ForeColor = Color.FromArgb(153, 153, 153)
+        t_password.PasswordChar = ""
         t_password.Text = "Type your password here"
     End Sub
     Public Sub borrar_confirmation_login()
@@ -799,7 +801,6 @@ Public Class main
             mostrar_aviso("There is not any password configured.", Color.Firebrick)
         Else
             borrar_password_local()
-            mostrar_panellogin()
         End If
 
     End Sub
@@ -1152,6 +1153,9 @@ Public Class main
         lnkCFG_cursor.Checked = True
         lnkCFG_alarm.Checked = True
         lnkCFG_usb.Checked = False
+        config.CFG_SAVELOGS = True
+        config.CFG_LOCKMOUSE = True
+        config.CFG_ALARM = True
         config.CFG_USB = False
         config.CFG_USB_NAME_DISP = ""
         config.CFG_PATH_BACKGROUND = config.CFG_PATH_DEFAULT_BACKGROUND

@@ -300,7 +300,7 @@ Public Class locker
         Me.TopMost = True
         t_password.Focus()
 
-        If usbcheck.checkUsb = True Then desactivar()
+        If usbcheck.checkUsb = True Then desactivar() : Exit Sub
 
         TProteccion.Enabled = True
     End Sub

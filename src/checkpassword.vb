@@ -2,7 +2,7 @@ Public Class checkpassword
 
 #Region "Inicialización"
 
-    Private Sub mauto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub checkpassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TopMost = True
         box1.Focus()
     End Sub

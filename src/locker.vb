@@ -15,7 +15,7 @@ Public Class locker
     Dim dia As String
     Dim cont_t_errores As Integer = 0
     Dim DESACTIVADO As Boolean = False
-    Dim CAPTURAS_HOY As String = GENERAL.D_CAPTURAS & DateAndTime.Now.Month & "." & DateAndTime.Now.Day & "." & DateAndTime.Now.Year & "\"
+    Dim CAPTURAS_HOY As String = general.d_capturas & DateAndTime.Now.Month & "." & DateAndTime.Now.Day & "." & DateAndTime.Now.Year & "\"
     Dim CX As Integer = My.Computer.Screen.Bounds.Width / 2
     Dim CY As Integer = My.Computer.Screen.Bounds.Height / 2
 #End Region
@@ -281,7 +281,7 @@ Public Class locker
 
     End Sub
 
-    Private Sub cbOk_Click(sender As Object, e As EventArgs) Handles cbDeactivate.Click
+    Private Sub cbDeactivate_Click(sender As Object, e As EventArgs) Handles cbDeactivate.Click
         btn_desactivar()
     End Sub
 

@@ -171,15 +171,15 @@ Public Class logo
 
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.Click
+    Private Sub lnkWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.Click
         Call cargarWebOficial()
     End Sub
 
-    Private Sub Label1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.MouseHover
+    Private Sub lnkWeb_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.MouseHover
         Me.lnkWeb.ForeColor = Color.GreenYellow
     End Sub
 
-    Private Sub Label1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.MouseLeave
+    Private Sub lnkWeb_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkWeb.MouseLeave
         Me.lnkWeb.ForeColor = Color.White
     End Sub
 

@@ -83,7 +83,7 @@ Public Class main
     End Sub
 
     '' Al iniciar el formulario
-    Private Sub menu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         centrarLogin(True)
         centrarMaster(False)
@@ -921,7 +921,7 @@ Public Class main
         End If
     End Sub
 
-    Private Sub menu_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+    Private Sub main_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         ' Minimizing sends the window to the tray with a balloon notice instead of leaving it on
         ' the taskbar.
         If Me.WindowState = FormWindowState.Minimized Then

@@ -7,13 +7,12 @@ Public Class AES
 
     Public Shared Function Encrypt(ByVal plainText As String, ByVal passPhrase As String, ByVal saltValue As String, ByVal hashAlgorithm As String, ByVal passwordIterations As Integer, ByVal initVector As String, ByVal keySize As Integer) As String
 
-        Dim initVectorBytes As Byte() = Nothing
-        initVectorBytes = Encoding.ASCII.GetBytes(initVector)
+        Dim initVectorBytes As Byte() = Encoding.ASCII.GetBytes(initVector)
 
         Dim saltValueBytes As Byte() = Encoding.ASCII.GetBytes(saltValue)
         Dim plainTextBytes As Byte() = Encoding.UTF8.GetBytes(plainText)
         Dim password As New PasswordDeriveBytes(passPhrase, saltValueBytes, hashAlgorithm, passwordIterations)
-        Dim keyBytes As Byte() = password.GetBytes(CInt(keySize / 8))
+        Dim keyBytes As Byte() = password.GetBytes(keySize \ 8)
 
         Dim symmetricKey As New RijndaelManaged() With {.Mode = CipherMode.CBC}
         Dim encryptor As ICryptoTransform = symmetricKey.CreateEncryptor(keyBytes, initVectorBytes)
@@ -34,13 +33,12 @@ Public Class AES
     Public Shared Function Decrypt(ByVal cipherText As String, ByVal passPhrase As String, ByVal saltValue As String, ByVal hashAlgorithm As String, ByVal passwordIterations As Integer, ByVal initVector As String, ByVal keySize As Integer) As String
 
         Try
-            Dim initVectorBytes As Byte() = Nothing
-            initVectorBytes = Encoding.ASCII.GetBytes(initVector)
+            Dim initVectorBytes As Byte() = Encoding.ASCII.GetBytes(initVector)
 
             Dim saltValueBytes As Byte() = Encoding.ASCII.GetBytes(saltValue)
             Dim cipherTextBytes() As Byte = Convert.FromBase64String(cipherText)
             Dim password As New PasswordDeriveBytes(passPhrase, saltValueBytes, hashAlgorithm, passwordIterations)
-            Dim keyBytes As Byte() = password.GetBytes(CInt(keySize / 8))
+            Dim keyBytes As Byte() = password.GetBytes(keySize \ 8)
 
             Dim symmetricKey As New RijndaelManaged() With {.Mode = CipherMode.CBC}
             Dim decryptor As ICryptoTransform = symmetricKey.CreateDecryptor(keyBytes, initVectorBytes)
@@ -63,7 +61,7 @@ Public Class AES
         If ciclos < 1 Then ciclos = 1
         If pass = "" Then pass = "!GFrcm*z7Gl%dGVyYWN0!XZlJDNN!¡wxN5"
         Try
-            Return AES.Encrypt(txt, pass, CStr(DES.CicloEncriptar(pass, pass, ciclos)), "SHA1", ciclos, "41B2c3s$e5F6g8H/", 256)
+            Return AES.Encrypt(txt, pass, DES.CicloEncriptar(pass, pass, ciclos), "SHA1", ciclos, "41B2c3s$e5F6g8H/", 256)
         Catch de As Exception
             Return ""
         End Try
@@ -72,7 +70,7 @@ Public Class AES
         If ciclos < 1 Then ciclos = 1
         If pass = "" Then pass = "!GFrcm*z7Gl%dGVyYWN0!XZlJDNN!¡wxN5"
         Try
-            Return AES.Decrypt(txt, pass, CStr(DES.CicloEncriptar(pass, pass, ciclos)), "SHA1", ciclos, "41B2c3s$e5F6g8H/", 256)
+            Return AES.Decrypt(txt, pass, DES.CicloEncriptar(pass, pass, ciclos), "SHA1", ciclos, "41B2c3s$e5F6g8H/", 256)
         Catch de As Exception
             Return ""
         End Try

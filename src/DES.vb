@@ -45,10 +45,7 @@ Public Class DES
         TripleDESWorker.Key = HashMD5.ComputeHash(ASCIIEncoding.ASCII.GetBytes(SecretKey))
         TripleDESWorker.Mode = CyphMode
         For i As Integer = 0 To TripleDESBytes.Length - 1
-            Dim ByInt As Integer = Convert.ToInt32(InputString.Substring(i * 2, 2), 16)
-            Dim cvBy As New System.ComponentModel.ByteConverter
-            TripleDESBytes(i) = Nothing
-            TripleDESBytes(i) = CByte(cvBy.ConvertTo(ByInt, GetType(Byte)))
+            TripleDESBytes(i) = Convert.ToByte(InputString.Substring(i * 2, 2), 16)
         Next
 
         Dim _MemStream As New System.IO.MemoryStream
@@ -58,29 +55,25 @@ Public Class DES
         CryptoDecryptStream = New Security.Cryptography.CryptoStream(_MemStream, DSCryptTransform, Security.Cryptography.CryptoStreamMode.Write)
         CryptoDecryptStream.Write(TripleDESBytes, 0, TripleDESBytes.Length)
         CryptoDecryptStream.FlushFinalBlock()
-        Dim DecryptedValue As New Text.StringBuilder
         Dim DESDecryptedBytes() As Byte
         DESDecryptedBytes = _MemStream.ToArray
         _MemStream.Close()
-        DecryptedValue.Append(UTF8Encoding.UTF8.GetString(DESDecryptedBytes))
 
-        Return DecryptedValue.ToString
+        Return UTF8Encoding.UTF8.GetString(DESDecryptedBytes)
     End Function
 
-    Public Shared Function CicloEncriptar(str As String, Optional pass As String = "", Optional CICLOS As Integer = 1) As Object
+    Public Shared Function CicloEncriptar(str As String, Optional pass As String = "", Optional CICLOS As Integer = 1) As String
         Dim x As Integer = 0
-        Dim result As String = ""
-        result = str
+        Dim result As String = str
         While x < CICLOS
             result = Encriptar(result, pass, CipherMode.ECB)
             x += 1
         End While
         Return result
     End Function
-    Public Shared Function CicloDesencriptar(str As String, Optional pass As String = "", Optional CICLOS As Integer = 1) As Object
+    Public Shared Function CicloDesencriptar(str As String, Optional pass As String = "", Optional CICLOS As Integer = 1) As String
         Dim x As Integer = 0
-        Dim result As String = ""
-        result = str
+        Dim result As String = str
         While x < CICLOS
             result = Desencriptar(result, pass, CipherMode.ECB)
             x += 1

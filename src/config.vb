@@ -24,11 +24,11 @@ Public Class config
             fichero.WriteLine("LOCKMOUSE=" & CFG_LOCKMOUSE.ToString)
             fichero.WriteLine("ALARM=" & CFG_ALARM.ToString)
             fichero.WriteLine("-----------------------------------")
-            fichero.WriteLine("USBLOCK=" & DES.CicloEncriptar(CFG_USB_NAME_DISP.ToString, "", 1))
+            fichero.WriteLine("USBLOCK=" & DES.CicloEncriptar(CFG_USB_NAME_DISP, "", 1))
             fichero.WriteLine("-----------------------------------")
 
             fichero.WriteLine("-----------------------------------")
-            fichero.WriteLine("PATH.BACKGROUND=" & CFG_PATH_BACKGROUND.ToString)
+            fichero.WriteLine("PATH.BACKGROUND=" & CFG_PATH_BACKGROUND)
             fichero.WriteLine("")
             fichero.WriteLine("-----------------------------------")
             fichero.WriteLine("-----------------------------------")

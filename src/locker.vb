@@ -47,20 +47,17 @@ Public Class locker
     End Sub
     Public Sub cargar_img()
         'cargamos la imagen de fondo
-        Dim TMP_PIC_LOAD As New PictureBox
         If My.Computer.FileSystem.FileExists(config.CFG_PATH_BACKGROUND) Then
-            TMP_PIC_LOAD.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_BACKGROUND)))
-            pmain.BackgroundImage = TMP_PIC_LOAD.Image 'Imagen que tendra el panel
+            pmain.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_BACKGROUND))) 'Imagen que tendra el panel
             pmain.BackgroundImageLayout = ImageLayout.Stretch
             mensaje.Visible = False
         Else
             If My.Computer.FileSystem.FileExists(config.CFG_PATH_DEFAULT_BACKGROUND) Then
-                TMP_PIC_LOAD.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_DEFAULT_BACKGROUND)))
-                pmain.BackgroundImage = TMP_PIC_LOAD.Image 'Imagen que tendra el panel
+                pmain.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(config.CFG_PATH_DEFAULT_BACKGROUND))) 'Imagen que tendra el panel
                 pmain.BackgroundImageLayout = ImageLayout.Stretch
                 mensaje.Visible = True
             Else
-                pmain.BackgroundImage = TMP_PIC_LOAD.Image 'Imagen que tendra el panel
+                pmain.BackgroundImage = Nothing 'Imagen que tendra el panel
                 pmain.BackgroundImageLayout = ImageLayout.Stretch
                 pmain.BackColor = Color.DarkSlateBlue
                 mensaje.Visible = True

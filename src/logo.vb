@@ -7,7 +7,7 @@ Public Class logo
     'General
     Private LICENCIA_ACEPTADA As Boolean = False
     'Ruta de la licencia
-    Private ReadOnly f_licencia As String = My.Application.Info.DirectoryPath & "\" & "License.ini"
+    Private ReadOnly f_licencia As String = My.Application.Info.DirectoryPath & "\License.ini"
 
     Public Sub New()
 

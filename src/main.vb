@@ -444,16 +444,13 @@ Public Class main
 
         '' Izquierda -> Derecha
         While pan.Location.X < x_objetivo
-            Dim np As Point = New Point(pan.Location.X + desplazamiento, pan.Location.Y)
-            pan.Location = New Point(np)
+            pan.Location = New Point(pan.Location.X + desplazamiento, pan.Location.Y)
             Application.DoEvents()
             System.Threading.Thread.Sleep(5)
         End While
 
         ' All parked panels share y0_login, whatever their own centred Y is.
-        Dim np1 As Point = New Point(-500, y0_login)
-
-        pan.Location = New Point(np1)
+        pan.Location = New Point(-500, y0_login)
         borrar_campos(True, True)
 
         ' With regresar True, the panel slides back to x0_login. Otherwise it stays hidden off to
@@ -461,8 +458,7 @@ Public Class main
         If regresar Then
             '' Derecha-> Izquierda
             While pan.Location.X < x0_login
-                Dim np2 As Point = New Point(pan.Location.X + desplazamiento, pan.Location.Y)
-                pan.Location = New Point(np2)
+                pan.Location = New Point(pan.Location.X + desplazamiento, pan.Location.Y)
                 Application.DoEvents()
                 System.Threading.Thread.Sleep(1)
             End While
@@ -589,10 +585,9 @@ Public Class main
     '' Borrar-Mover campos
     Public Sub moverPanelIzquierda(ByVal pan As Panel)
         '' Mueve los paneles a la izquierda de la ventana
-        Dim np As Point = New Point(-500, y0_login)
         ' The panel is parked just off the left edge, at X = -500 and the login Y, ready to slide
         ' in.
-        pan.Location = New Point(np)
+        pan.Location = New Point(-500, y0_login)
         borrar_campos(True, True)
     End Sub
     ''' <summary>

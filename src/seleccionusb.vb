@@ -14,7 +14,7 @@ Public Class seleccionusb
             For Each di In My.Computer.FileSystem.Drives
                 ' IsReady skips readers with no media in them, whose VolumeLabel would throw.
                 If di.DriveType = IO.DriveType.Removable AndAlso di.IsReady Then
-                    Dim DriveLabel As String = di.VolumeLabel.ToUpper().ToUpper
+                    Dim DriveLabel As String = di.VolumeLabel.ToUpper()
                     ' Only labels are listed, so an unlabeled drive shows as blank and same-named
                     ' drives look identical.
                     Me.dispositivos.Items.Add(DriveLabel)

@@ -5,12 +5,10 @@ Public Class usbcheck
     Public Shared Function checkUsb() As Boolean
         If config.CFG_USB_NAME_DISP = "" Or config.CFG_USB = False Then Return False
         Dim usbList As New ArrayList
-        Dim currentLabel As String
         Try
             For Each di As DriveInfo In My.Computer.FileSystem.Drives
                 If di.DriveType = DriveType.Removable AndAlso di.IsReady Then
-                    currentLabel = di.VolumeLabel.ToUpper.ToUpper
-                    usbList.Add(currentLabel)
+                    usbList.Add(di.VolumeLabel.ToUpper)
                 End If
             Next
 

@@ -1,4 +1,4 @@
-' Job 8: the update check against the stand-in of the vendor's web server
+' The update check against the stand-in of the vendor's web server
 Imports System.Net
 
 Public Class ActualizacionTests

@@ -1,4 +1,4 @@
-' Job 2 (agreement from Help), job 3 (About) and job 9 (vendor pages to the URL opener)
+' The agreement from Help, About, and the vendor pages handed to the URL opener
 Public Class AyudaTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-' Job 10: minimize to the tray, restore, and closing that asks first
+' Minimize to the tray, restore, and closing that asks first
 Public Class BandejaTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-' Job 5: the lock, its demo password, the lock screen's errors and reports
+' The lock, its demo password, the lock screen's errors and reports
 Public Class BloqueoTests
 
     Public Sub New()

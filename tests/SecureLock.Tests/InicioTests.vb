@@ -1,4 +1,4 @@
-' Job 1 (start) and job 10 (exit with confirmation)
+' The start, and exit with confirmation
 Public Class InicioTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-' Job 4: set, change and delete the initial password
+' Set, change and delete the initial password
 Public Class MaestraTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-' Job 7: the options panel, and the lock screen's background
+' The options panel, and the lock screen's background
 Public Class OpcionesTests
 
     Public Sub New()

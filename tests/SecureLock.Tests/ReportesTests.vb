@@ -1,4 +1,4 @@
-' Job 6: the reports viewer reads what the lock screen writes
+' The reports viewer reads what the lock screen writes
 Public Class ReportesTests
 
     Public Sub New()

@@ -57,7 +57,7 @@ Public Class locker
                 pmain.BackgroundImageLayout = ImageLayout.Stretch
                 mensaje.Visible = True
             Else
-                pmain.BackgroundImage = Nothing 'Imagen que tendra el panel
+                pmain.BackgroundImage = Nothing
                 pmain.BackgroundImageLayout = ImageLayout.Stretch
                 pmain.BackColor = Color.DarkSlateBlue
                 mensaje.Visible = True
